@@ -259,7 +259,7 @@ Partial Public Class FrmDiagnostic
     Private Sub ImageCheck(Optional ByVal img As PictureBox = Nothing, Optional ByVal value As Boolean = Nothing)
         If (value) Then
             If Not (img Is Nothing) Then
-                img.Image = ListaLed.Images(0)
+                img.Image = ListaLed.Images(2)
                 img.BorderStyle = BorderStyle.FixedSingle
             End If
         Else
