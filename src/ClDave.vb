@@ -39,8 +39,17 @@ Public MustInherit Class ClDave
     Friend MustOverride Function ComandoSetup() As String
     ''' <summary>Reads a C or W reply, split on spaces, into the setup.</summary>
     Friend MustOverride Sub LeggiSetup(ByVal campi() As String)
-    ''' <summary>Reads an S reply, split on spaces: state, flags, readings, reading states.</summary>
-    Friend MustOverride Sub LeggiStato(ByVal campi() As String)
+    ''' <summary>
+    ''' Reads an S reply, split on spaces: state, flags, readings, reading states; here the state
+    ''' and the flags that both units have first.
+    ''' </summary>
+    Friend Overridable Sub LeggiStato(ByVal campi() As String)
+        Stato = Val(campi(1))
+        Tamper = Flag(campi(2), 0)
+        Errore = Flag(campi(2), 1)
+        SupplyError = Flag(campi(2), 2)
+        BatteryError = Flag(campi(2), 3)
+    End Sub
 
     ''' <summary>One flag of a field of 0/1 characters.</summary>
     Protected Shared Function Flag(ByVal campo As String, ByVal i As Integer) As Boolean

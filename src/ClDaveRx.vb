@@ -67,11 +67,7 @@ Public Class ClDaveRx
     End Sub
 
     Friend Overrides Sub LeggiStato(ByVal campi() As String)
-        Stato = Val(campi(1))
-        Tamper = Flag(campi(2), 0)
-        Errore = Flag(campi(2), 1)
-        SupplyError = Flag(campi(2), 2)
-        BatteryError = Flag(campi(2), 3)
+        MyBase.LeggiStato(campi)
         LowSensitivity = Flag(campi(2), 4)
         Interference = Flag(campi(2), 5)
         WrongFrequency = Flag(campi(2), 6)

@@ -45,11 +45,7 @@ Public Class ClDaveTx
     End Sub
 
     Friend Overrides Sub LeggiStato(ByVal campi() As String)
-        Stato = Val(campi(1))
-        Tamper = Flag(campi(2), 0)
-        Errore = Flag(campi(2), 1)
-        SupplyError = Flag(campi(2), 2)
-        BatteryError = Flag(campi(2), 3)
+        MyBase.LeggiStato(campi)
         OutputError = Flag(campi(2), 4)
         ExternalOff = Flag(campi(2), 5)
         OutputVoltage = Val(campi(3))

@@ -116,13 +116,13 @@ Public Class ProveDiagnostica
             Finestra.Rispondi("Save As", "Save", file)
             diagnostica.BtnLogging.PerformClick()
             Assert.Equal("&Stop logger", diagnostica.BtnLogging.Text)
+            Assert.StartsWith("Time" & vbTab & "Rx Connessa", Leggi(file))
             Gateway.Comando("R1 Temperature 31.5")
             Assert.True(Attendi(Function() Principale.ImgLog1.Visible AndAlso Leggi(file).Contains(vbTab & "31.5" & vbTab)))
             diagnostica.BtnLogging.PerformClick()
             Assert.Equal("&Start logger", diagnostica.BtnLogging.Text)
         End Using
         Dim righe() As String = IO.File.ReadAllLines(file)
-        Assert.StartsWith("Time" & vbTab & "Rx Connessa", righe(0))
         Assert.Equal(righe(0).Split(ControlChars.Tab).Length, righe(righe.Length - 1).Split(ControlChars.Tab).Length)
         Assert.False(Attendi(Function() IO.File.ReadAllLines(file).Length > righe.Length, 1))
     End Sub
