@@ -210,8 +210,8 @@ Partial Public Class FrmDiagnostic
         If (RBtnRxFreq3.Checked) Then objSetupRx.Frequency = 3
         If (RBtnRxFreq4.Checked) Then objSetupRx.Frequency = 4
         objSetupRx = Nothing
-        ' The text is converted with the current culture; text that is not a number throws
-        ' InvalidCastException, and by then the setup flags above have already been written.
+        ' The text is converted with the current culture; BtnInviaRx_Click has checked that it is
+        ' a number.
         MWDave.Rx(NrColonnina - 1).ConfigAlarmDelayTime = CType(TxtRxADTime.Text, Double)
         MWDave.Rx(NrColonnina - 1).ConfigSensitivity = CType(TxtRxASens.Text, Double)
 
@@ -322,6 +322,12 @@ Partial Public Class FrmDiagnostic
     End Sub
 
     Private Sub BtnInviaRx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnInviaRx.Click
+        ' Delay time and sensitivity are checked before anything is changed, so a box left empty
+        ' or not a number leaves the setup as it was and sends nothing.
+        If Not IsNumeric(TxtRxADTime.Text) OrElse Not IsNumeric(TxtRxASens.Text) Then
+            MessageBox.Show("Delay time and sensitivity must be numbers.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ' The button is disabled first so a second click cannot start another send. The send flag
         ' is raised last, only after the setup already holds the new form values.
         BtnInviaRx.Enabled = False

@@ -39,7 +39,7 @@ Public Class ProveDiagnostica
     End Sub
 
     <Fact>
-    Public Sub SendRxSetup_ReachesUnit_BoxesTakeDigitsUpToMaximum()
+    Public Sub SendRxSetup_ReachesUnit_BoxesTakeDigitsUpToMaximum_EmptyBoxSendsNothing()
         Connetti()
         Using diagnostica As New FrmDiagnostic With {.NrColonnina = 1}
             diagnostica.Show()
@@ -57,6 +57,12 @@ Public Class ProveDiagnostica
 
             diagnostica.ChkRxSeOff.Checked = True
             diagnostica.RBtnRxFreq3.Checked = True
+            diagnostica.TxtRxADTime.Text = ""
+            Dim errore As Finestra = Finestra.Rispondi("Error", "OK")
+            diagnostica.BtnInviaRx.PerformClick()
+            Assert.True(errore.Vista)
+            Assert.False(MWDave.Rx(0).Setup.RxOff)
+            Assert.True(diagnostica.BtnInviaRx.Enabled)
             diagnostica.TxtRxADTime.Text = "450"
             diagnostica.TxtRxASens.Text = "70"
             diagnostica.BtnInviaRx.PerformClick()
