@@ -358,8 +358,6 @@ Partial Public Class FrmDiagnostic
 
     Private Sub BtnLogging_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLogging.Click
 
-        Dim dialog As SaveFileDialog
-
         ' The button acts as a toggle; its image and text always describe the next action, not the
         ' current state.
         If (MWDave.Loggers(NrColonnina - 1).Running) Then
@@ -368,36 +366,38 @@ Partial Public Class FrmDiagnostic
             BtnLogging.Text = "&Start logger"
         Else
 
-            dialog = New SaveFileDialog()
+            ' The dialog is disposed when the click ends, whether it was cancelled or not.
+            Using dialog As New SaveFileDialog()
 
-            With dialog
-                ' With AddExtension and DefaultExt, a name typed without an extension gets .txt
-                ' added.
-                .AddExtension = True
-                .AutoUpgradeEnabled = True
-                ' The file may not exist yet, but its folder must exist.
-                .CheckFileExists = False
-                .CheckPathExists = True
-                .CreatePrompt = False
-                .DefaultExt = ".txt"
-                .Filter = "Text file|*.txt"
-                ' Choosing an existing file asks before it is replaced.
-                .OverwritePrompt = True
-                .ValidateNames = True
+                With dialog
+                    ' With AddExtension and DefaultExt, a name typed without an extension gets .txt
+                    ' added.
+                    .AddExtension = True
+                    .AutoUpgradeEnabled = True
+                    ' The file may not exist yet, but its folder must exist.
+                    .CheckFileExists = False
+                    .CheckPathExists = True
+                    .CreatePrompt = False
+                    .DefaultExt = ".txt"
+                    .Filter = "Text file|*.txt"
+                    ' Choosing an existing file asks before it is replaced.
+                    .OverwritePrompt = True
+                    .ValidateNames = True
 
-                ' Cancelling leaves the logger stopped and the button unchanged.
-                If .ShowDialog <> DialogResult.OK Then
-                    Exit Sub
-                End If
+                    ' Cancelling leaves the logger stopped and the button unchanged.
+                    If .ShowDialog <> DialogResult.OK Then
+                        Exit Sub
+                    End If
 
-                ' The button switches to Stop only when StartLogger reports success; on failure it
-                ' stays on Start so the operator can try again.
-                If MWDave.Loggers(NrColonnina - 1).StartLogger(.FileName) Then
-                    BtnLogging.Image = My.Resources.database_remove_48
-                    BtnLogging.Text = "&Stop logger"
-                End If
+                    ' The button switches to Stop only when StartLogger reports success; on failure it
+                    ' stays on Start so the operator can try again.
+                    If MWDave.Loggers(NrColonnina - 1).StartLogger(.FileName) Then
+                        BtnLogging.Image = My.Resources.database_remove_48
+                        BtnLogging.Text = "&Stop logger"
+                    End If
 
-            End With
+                End With
+            End Using
         End If
 
     End Sub
