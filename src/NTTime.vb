@@ -6,18 +6,18 @@ Public Class NTTime
 #Region "NtQuerySystemTime"
 
     <DllImport("kernel32", CharSet:=CharSet.Auto, SetLastError:=True, EntryPoint:="LoadLibrary")> _
-    Private Shared Function LoadLibrary(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef LibFilePath As String) As Integer
+    Private Shared Function LoadLibrary(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef LibFilePath As String) As IntPtr
     End Function
 
     <DllImport("kernel32", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True,
      EntryPoint:="GetProcAddress")>
-    Private Shared Function GetProcAddress(ByVal ModuleHandle As Integer,
+    Private Shared Function GetProcAddress(ByVal ModuleHandle As IntPtr,
      <MarshalAs(UnmanagedType.VBByRefStr)> _
-     ByRef ProcName As String) As Integer
+     ByRef ProcName As String) As IntPtr
     End Function
 
     <DllImport("kernel32", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True, EntryPoint:="FreeLibrary")>
-    Private Shared Function FreeLibrary(ByVal ModuleHandle As Integer) As Integer
+    Private Shared Function FreeLibrary(ByVal ModuleHandle As IntPtr) As Integer
     End Function
 
     Private Delegate Function NtQuerySystemTime(ByVal time As IntPtr) As Integer
@@ -28,8 +28,8 @@ Public Class NTTime
     ''' 64-bit system time.
     ''' </summary>
     Private Shared BufPtr As IntPtr = Marshal.AllocHGlobal(8)
-    Private Shared DLLHandle As Integer
-    Private Shared FuncAddress As Integer
+    Private Shared DLLHandle As IntPtr
+    Private Shared FuncAddress As IntPtr
 
     Public Shared Function GetTickCount() As Long
         Dim TimeArray(0) As Long
@@ -48,7 +48,7 @@ Public Class NTTime
             End If
             Fptr = _
               Marshal.GetDelegateForFunctionPointer(
-                New IntPtr(FuncAddress), GetType(NtQuerySystemTime))
+                FuncAddress, GetType(NtQuerySystemTime))
             If Fptr Is Nothing Then
                 DLLHandle = 0
                 Return 0
