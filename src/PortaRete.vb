@@ -29,7 +29,12 @@ Public Class PortaRete
     End Property
 
     Public Sub Close()
-        sck.GetStream.Close()
+        ' A link that dropped or never connected has no stream; the client is closed all the same.
+        Try
+            sck.GetStream.Close()
+        Catch ex As Exception
+
+        End Try
         sck.Close()
     End Sub
 
@@ -78,12 +83,14 @@ Public Class PortaRete
 
         sck = New TcpClient
         res = sck.BeginConnect(ipep.Address, ipep.Port, Nothing, Nothing)
-        ' Waits at most 1000 ms for the connection, then closes the client and throws.
+        ' Waits at most 1000 ms for the connection, then closes the client and throws; a refused
+        ' or failed connection throws from EndConnect.
         suc = res.AsyncWaitHandle.WaitOne(1000, True)
         If Not suc Then
             sck.Close()
             Throw New Exception("Apertura canale TCP fallita")
         End If
+        sck.EndConnect(res)
     End Sub
 
     Public Property PortName() As String
