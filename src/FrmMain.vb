@@ -535,7 +535,7 @@ Public Class FrmMain
     End Sub
     Private Sub LoadConfiguration(ByVal fn As String)
 
-        Dim fs As FileStream
+        Dim fs As FileStream = Nothing
         Dim formatter As BinaryFormatter
 
         Try
@@ -577,6 +577,9 @@ Public Class FrmMain
             fs.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ' A file that could not be read to the end is closed too.
+            If fs IsNot Nothing Then fs.Close()
         End Try
 
     End Sub
