@@ -283,7 +283,7 @@ Partial Public Class FrmDiagnostic
         RiempiDettaglioDiagnostica()
 
         ' A state other than these three leaves the previous picture in place.
-        Select Case CType(MWDave.Rx(NrColonnina - 1).Stato, ClMWDave.EnumStato)
+        Select Case MWDave.Rx(NrColonnina - 1).Stato
             Case ClMWDave.EnumStato.Riposo
                 Me.PBoxRx.Image = My.Resources.MWDaveRxAllRiposo
             Case ClMWDave.EnumStato.PreAllarme
@@ -292,7 +292,7 @@ Partial Public Class FrmDiagnostic
                 Me.PBoxRx.Image = My.Resources.MWDaveRxAllAllarme
         End Select
 
-        Select Case CType(MWDave.Tx(NrColonnina - 1).Stato, ClMWDave.EnumStato)
+        Select Case MWDave.Tx(NrColonnina - 1).Stato
             Case ClMWDave.EnumStato.Riposo
                 Me.PBoxTx.Image = My.Resources.MWDaveTxAllRiposo
             Case ClMWDave.EnumStato.PreAllarme
