@@ -46,16 +46,16 @@ Partial Public Class FrmDiagnostic
     ''' refresh.
     ''' </summary>
     Private Sub RiempiDettaglioRxConfig()
-        Dim RxSupportClass As ClDaveRx.ClRxSetup = MainModule.MWDave.Rx(NrColonnina - 1).Setup
-        ChkRxSeOff.Checked = RxSupportClass.RxOff
-        ChkRxSeTest.Checked = RxSupportClass.Test
-        ChkRxSeLSens.Checked = RxSupportClass.LowSensitivity
-        ChkRxSeBalIn.Checked = RxSupportClass.BalancedInput
-        ChkRxSeUDTest.Checked = RxSupportClass.UpDownTest
-        ChkRxSeBatCon.Checked = RxSupportClass.BatteryConnect
+        Dim objSetupRx As ClDaveRx.ClRxSetup = MainModule.MWDave.Rx(NrColonnina - 1).Setup
+        ChkRxSeOff.Checked = objSetupRx.RxOff
+        ChkRxSeTest.Checked = objSetupRx.Test
+        ChkRxSeLSens.Checked = objSetupRx.LowSensitivity
+        ChkRxSeBalIn.Checked = objSetupRx.BalancedInput
+        ChkRxSeUDTest.Checked = objSetupRx.UpDownTest
+        ChkRxSeBatCon.Checked = objSetupRx.BatteryConnect
         ' Only 1, 2 and 3 select their own button. Any other value, including 0 or anything above
         ' 4, shows channel 4.
-        Select Case RxSupportClass.Frequency
+        Select Case objSetupRx.Frequency
             Case 1
                 RBtnRxFreq1.Checked = True
             Case 2
@@ -65,7 +65,7 @@ Partial Public Class FrmDiagnostic
             Case Else
                 RBtnRxFreq4.Checked = True
         End Select
-        RxSupportClass = Nothing
+        objSetupRx = Nothing
         ' Alarm delay and sensitivity come from the Rx object itself, not from its Setup.
         TxtRxADTime.Text = MainModule.MWDave.Rx(NrColonnina - 1).AlarmDelayTime
         TxtRxASens.Text = MainModule.MWDave.Rx(NrColonnina - 1).Sensitivity
@@ -75,12 +75,12 @@ Partial Public Class FrmDiagnostic
     ''' refresh.
     ''' </summary>
     Private Sub RiempiDettaglioTxConfig()
-        Dim TxSupportClass As ClDaveTx.ClTxSetup = MainModule.MWDave.Tx(NrColonnina - 1).Setup
+        Dim objSetupTx As ClDaveTx.ClTxSetup = MainModule.MWDave.Tx(NrColonnina - 1).Setup
         ' The check box shows the off state, so it is the inverse of TxOn: checked means the
         ' transmitter is off.
-        ChkTxSeOnOff.Checked = Not TxSupportClass.TxOn
-        ChkTxSeBatCon.Checked = TxSupportClass.BatteryConnect
-        Select Case TxSupportClass.Frequency
+        ChkTxSeOnOff.Checked = Not objSetupTx.TxOn
+        ChkTxSeBatCon.Checked = objSetupTx.BatteryConnect
+        Select Case objSetupTx.Frequency
             Case 1
                 RBtnTxFreq1.Checked = True
             Case 2
@@ -90,7 +90,7 @@ Partial Public Class FrmDiagnostic
             Case Else
                 RBtnTxFreq4.Checked = True
         End Select
-        TxSupportClass = Nothing
+        objSetupTx = Nothing
     End Sub
 
 End Class
