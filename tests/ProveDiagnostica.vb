@@ -3,7 +3,7 @@ Imports System.Drawing
 Imports System.IO
 Imports System.Reflection
 
-''' <summary>Jobs of the diagnostic window of pair 1: readings, setup sending, setup re-read, logger, analysis.</summary>
+''' <summary>Tests of the diagnostic window of pair 1: readings, setup sending, setup re-read, logger, analysis.</summary>
 Public Class ProveDiagnostica
     Inherits Banco
 

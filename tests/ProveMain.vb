@@ -1,7 +1,7 @@
 Imports System.Diagnostics
 Imports System.IO
 
-''' <summary>Jobs of the main window: start, connect, pairs, names, configuration files, exit.</summary>
+''' <summary>Tests of the main window: start, connect, pairs, names, configuration files, exit.</summary>
 Public Class ProveMain
     Inherits Banco
 
