@@ -56,7 +56,6 @@ Partial Public Class FrmDiagnostic
         ImageCheck(PBRxSeBalIn, objSetupRx.BalancedInput)
         ImageCheck(PBRxSeUDTest, objSetupRx.UpDownTest)
         ImageCheck(PBRxSeBatConn, objSetupRx.BatteryConnect)
-        ImageCheck(PBRxSeRxOff, objSetupRx.RxOff)
         InRxSeFreq.Text = objSetupRx.Frequency
 
         objSetupRx = Nothing
