@@ -1,5 +1,4 @@
 Imports System.Runtime.InteropServices
-Imports Microsoft.Win32.SafeHandles
 
 Public Class NTTime
 

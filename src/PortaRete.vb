@@ -1,4 +1,3 @@
-Imports System.IO.Ports
 Imports System.Net.Sockets
 Imports System.Net
 
