@@ -42,8 +42,8 @@ Public Class FrmMain
     ''' <remarks></remarks>
     Private Sub FrmMain_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
 
-        ' MWDave is Nothing if Connect was never pressed. End then terminates the process at once,
-        ' after the background work has been told to stop.
+        ' MainModule creates MWDave at start, so it is there even if Connect was never pressed.
+        ' End then terminates the process at once, after the background work has been told to stop.
         If MWDave IsNot Nothing Then
             MWDave.StopBackground()
         End If
@@ -374,7 +374,7 @@ Public Class FrmMain
     ''' <remarks></remarks>
     Private Sub BtnConnetti_Click(sender As Object, e As EventArgs) Handles BtnConnetti.Click
         ' A second Connect reuses the same ClMWDave and stops its background work before the port
-        ' is reopened. The object is only created on the first Connect.
+        ' is reopened. MainModule creates the object at start.
         If MWDave IsNot Nothing Then
             MWDave.StopBackground()
         Else
